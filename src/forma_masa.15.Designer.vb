@@ -1,0 +1,4 @@
+Partial Class forma_masa
+    Inherits System.Windows.Forms.Form
+
+End Class
