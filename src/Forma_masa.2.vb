@@ -6,7 +6,7 @@ Partial Public Class forma_masa
     Inherits System.Windows.Forms.Form
 
     '========================================================================================
-    Private Sub forma_masa_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub forma_masa_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' verificare_joc_inceput runs before the other windows close; End then stops the process
         ' at once, so no further form events run.
         verificare_joc_inceput()
@@ -17,7 +17,7 @@ Partial Public Class forma_masa
 
     '========================================================================================
     'evenimentul LOAD
-    Private Sub forma_masa_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub forma_masa_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Seeds Rnd from the system timer so each run deals differently; it must run before any
         ' Rnd call.
         Randomize() 'generatorul de numere aleatoare
@@ -251,7 +251,7 @@ Partial Public Class forma_masa
     '========================================================================================
     'procedura pentru mouse move pe formularul jocului
     'se schimba culorile
-    Private Sub forma_masa_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub forma_masa_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         label_site.ForeColor = Color.Black 'se face culoarea textului in negru
 
         '--------------------------------------------------------------
