@@ -11,6 +11,7 @@ Public Class forma_optiuni
 
         ' Every exit path (OK, Anulare, Salvare, closing) hides this form and sets
         ' forma_masa.Enabled back to True; any new exit path must do the same.
+        e.Cancel = True
         Me.Visible = False
         forma_masa.Enabled = True
         forma_masa.Focus()
