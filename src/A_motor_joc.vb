@@ -55,7 +55,7 @@ Atribuire_puncte:   Call calculare_punctaj()
             ultimul = primul - 1
             If ultimul < 1 Then ultimul = nr_jucatori
         Next joc
-        forma_optiuni.frame_animatie.Enabled = True
+        forma_optiuni.frame_punctare.Enabled = True
         forma_optiuni.frame_nume_jucatori.Enabled = True
         forma_optiuni.frame_tip_joc.Enabled = True
         forma_optiuni.optiune_joc_frunte.Enabled = True

@@ -111,8 +111,8 @@ Module G_prelucrare_parte_grafica
         ' Centres the form on the primary screen; with 3 players the width is 910.
         forma_masa.Left = CInt(CInt(dim_ecran_1) / 2 - forma_masa.Width / 2)
         For i = 1 To 4
-            ' The legend moves down 720 for each player above three.
-            label_legenda(i).Top = 5910 + 720 * (nr_jucatori - 3)
+            ' The legend stands under the table, which grows 45 for each player above three.
+            label_legenda(i).Top = 548 - (6 - nr_jucatori) * 45
             label_legenda(i).Visible = True
         Next
         forma_masa.shape_masa.Visible = True
