@@ -12,6 +12,8 @@ Public MustInherit Class Masa
     ''' <summary>Licitatia jucatorului 1; daca e oprita, o alege pe cea de dupa ea.</summary>
     Protected licitatie_om As Integer = 0
     Protected dialoguri As New List(Of String)
+    ''' <summary>Licitatiile oprite cand a licitat jucatorul 1.</summary>
+    Protected licitatii_oprite As List(Of Integer)
 
     Protected Sub New()
         For Each fisier In {"whist.txt", "whist_top.txt"}
@@ -53,6 +55,25 @@ Public MustInherit Class Masa
         masa.Show()
     End Sub
 
+    ''' <summary>Un meci nou de n jucatori, oprit la prima runda, cu mainile si licitatiile goale.</summary>
+    Protected Shared Sub Runda(n As Byte, carti As Byte)
+        nr_jucatori = n
+        initializare_joc_nou()
+        contor_joc = 1
+        joc_curent = carti
+        For Each vector As Array In {carti_jucatori, vector_licitate, vector_facute, vector_carti_date, culoare_jucata, popa_major}
+            Array.Clear(vector, 0, vector.Length)
+        Next
+    End Sub
+
+    ''' <summary>Pune cartile date (coduri despartite prin spatii) in mana jucatorului.</summary>
+    Protected Shared Sub Impart(jucator As Integer, mana As String)
+        Dim carti = mana.Split(" "c)
+        For k = 1 To carti.Length
+            carti_jucatori(jucator, k) = CByte(carti(k - 1))
+        Next
+    End Sub
+
     Protected Shared Sub Clic(control As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
@@ -67,6 +88,7 @@ Public MustInherit Class Masa
             End If
         Next
         If gasit AndAlso label_licitare_joc(0).Visible Then
+            licitatii_oprite = Enumerable.Range(0, joc_curent + 1).Where(Function(k) Not label_licitare_joc(k).Enabled).ToList()
             Dim licitatie = licitatie_om
             If Not label_licitare_joc(licitatie).Enabled Then licitatie += 1
             Clic(label_licitare_joc(licitatie))
