@@ -75,7 +75,12 @@ Public MustInherit Class Masa
     End Sub
 
     Protected Shared Sub Clic(control As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        Ridica(control, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Ridica evenimentul controlului cum l-ar ridica Windows Forms.</summary>
+    Protected Shared Sub Ridica(control As Control, eveniment As String, argumente As EventArgs)
+        GetType(Control).GetMethod(eveniment, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {argumente})
     End Sub
 
     Private Sub ceas_Tick(sender As Object, e As EventArgs) Handles ceas.Tick

@@ -29,4 +29,15 @@ Public Class PornireTest
         Assert.False(fereastra.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub miscarea_pe_masa_goala_readuce_culorile_numerelor_si_ale_site_ului()
+        Pornire()
+        Dim miscare As New MouseEventArgs(MouseButtons.None, 0, 1, 1, 0)
+        Ridica(label_licitare_joc(0), "OnMouseMove", miscare)
+        Ridica(masa.label_site, "OnMouseMove", miscare)
+        Assert.Equal({Drawing.Color.Red, Drawing.Color.Blue}, {label_licitare_joc(0).ForeColor, masa.label_site.ForeColor})
+        Ridica(masa, "OnMouseMove", miscare)
+        Assert.Equal({Drawing.Color.Black, Drawing.Color.Black}, {label_licitare_joc(0).ForeColor, masa.label_site.ForeColor})
+    End Sub
+
 End Class
