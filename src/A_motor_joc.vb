@@ -8,15 +8,15 @@ Module A_motor_joc
         ' Each pass plays one round; vector_numar_jocuri gives how many cards each player holds in
         ' it.
         For joc = 1 To nr_total_jocuri 'clasica
+            contor_joc = contor_joc + 1
+            joc_curent = vector_numar_jocuri(joc)
+' A replayed hand jumps back here without advancing contor_joc, so it redeals into the same score
+' row with the played-suit trackers cleared.
+Refacere_mana:
             For i = 0 To 3
                 popa_major(i) = 0
                 culoare_jucata(i) = 0
             Next
-            contor_joc = contor_joc + 1
-            joc_curent = vector_numar_jocuri(joc)
-' A replayed hand jumps back here without advancing contor_joc, so it redeals into the same score
-' row.
-Refacere_mana:
             Call impartire_carti_si_atu()
             Call motor_licitare()
             For contor_temporar = 1 To joc_curent

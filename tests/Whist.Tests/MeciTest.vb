@@ -36,8 +36,23 @@ Public Class MeciTest
     Public Sub meciul_se_incheie_cu_castigatorul_salvat_si_aratat_in_statistica()
         Pornire()
         optiuni.optiune_repetare.Checked = True
+        ' Nimeni nu-si face licitatia in prima mana, deci se reimparte; mana noua nu mosteneste
+        ' culorile jucate in cea aruncata.
+        Array.Clear(vector_carti_date, 0, vector_carti_date.Length)
+        Dim repetata = False, culori_la_repetare As Byte() = Nothing
+        AddHandler ceas.Tick, Sub()
+                                  If Not repetata AndAlso vector_carti_date(1) <> 0 Then
+                                      repetata = True
+                                      For j = 1 To 3
+                                          vector_facute(j) = 9
+                                      Next
+                                  ElseIf repetata AndAlso culori_la_repetare Is Nothing AndAlso vector_facute(1) = 0 Then
+                                      culori_la_repetare = culoare_jucata.ToArray()
+                                  End If
+                              End Sub
         ceas.Start()
         masa.menu_jucatori_3.PerformClick()
+        Assert.Equal(New Byte() {0, 0, 0, 0}, culori_la_repetare)
 
         Dim scoruri = Enumerable.Range(1, 3).Select(Function(j) CInt(label_scor(20 * 6 + j).Text)).ToList()
         Dim maxim = scoruri.Max(), castigator = scoruri.LastIndexOf(maxim) + 1
