@@ -119,14 +119,14 @@ Module G_decartare_carti_jucatori
             If carte_cea_mai_mare Mod 4 = vector_carti_date(i_dec) Mod 4 And vector_carti_date(i_dec) > carte_cea_mai_mare Then carte_cea_mai_mare = vector_carti_date(i_dec)
         Next
 
-        ' carte_atu ends as the highest atu card on the table, or 0 if none has been played. The
-        ' second pass raises whatever the first pass picked.
+        ' carte_atu ends as the highest atu card on the table, or 0 if none has been played or the
+        ' round has no atu. The second pass raises whatever the first pass picked.
         For i_dec = 1 To nr_jucatori
-            If vector_carti_date(i_dec) Mod 4 = atu Mod 4 Then carte_atu = vector_carti_date(i_dec)
+            If vector_carti_date(i_dec) Mod 4 = atu Mod 4 And atu <> 0 Then carte_atu = vector_carti_date(i_dec)
         Next
 
         For i_dec = 1 To nr_jucatori
-            If vector_carti_date(i_dec) Mod 4 = atu Mod 4 And vector_carti_date(i_dec) > carte_atu Then carte_atu = vector_carti_date(i_dec)
+            If vector_carti_date(i_dec) Mod 4 = atu Mod 4 And atu <> 0 And vector_carti_date(i_dec) > carte_atu Then carte_atu = vector_carti_date(i_dec)
         Next
 
         'ia cartile de atu
@@ -195,10 +195,10 @@ Module G_decartare_carti_jucatori
             ordonat = False
             For i_dec_c = 1 To joc_curent
                 ' A card passes when no other card in the hand shares its suit, and the last
-                ' passing slot wins. An empty slot also passes and writes 0 here.
+                ' passing slot wins. Empty slots are skipped.
                 If i_dec <> i_dec_c And carti_jucatori(jucator_curent, i_dec) <> 0 And carti_jucatori(jucator_curent, i_dec_c) <> 0 And carti_jucatori(jucator_curent, i_dec) Mod 4 = carti_jucatori(jucator_curent, i_dec_c) Mod 4 Then ordonat = True
             Next
-            If ordonat = False Then
+            If ordonat = False And carti_jucatori(jucator_curent, i_dec) <> 0 Then
                 carte_mica_socita = carti_jucatori(jucator_curent, i_dec)
                 carte_mica_socita_pozitie = i_dec
                 If carte_mica_socita Mod 4 <> atu Mod 4 Then

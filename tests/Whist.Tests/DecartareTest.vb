@@ -49,4 +49,20 @@ Public Class DecartareTest
         Assert.Equal("1", label_facute(castigator).Text)
     End Sub
 
+    ''' <summary>Calculatorul (jucatorul 2) mai vrea o levata; 0 e un loc gol in mana.</summary>
+    <Theory>
+    <InlineData(41, 3, "38 0 33", 0, 38)>
+    <InlineData(0, 8, "32 44 51", 36, 44)>
+    Public Sub calculatorul_care_mai_vrea_levate_deschide_cu_cartea_singura_si_fara_atu_incearca_sa_ia(atu_runda As Byte, carti As Byte, mana As String, carte_deschisa As Byte, asteptat As Integer)
+        Pornire()
+        Runda(3, carti)
+        atu = atu_runda
+        prima_mana = If(carte_deschisa = 0, 2, 1)
+        vector_carti_date(1) = carte_deschisa
+        vector_licitate(2) = 1
+        Impart(2, mana)
+        decartare_robot(2)
+        Assert.Equal(asteptat, CInt(vector_carti_date(2)))
+    End Sub
+
 End Class
