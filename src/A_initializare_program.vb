@@ -8,9 +8,6 @@ Module A_initializare_program
     Sub initializare_joc_nou()
         '''''''''''''''''''''' initializarea a toate variabilele necesare unui joc nou
 
-        Dim putere As Boolean = True
-
-
         '''' initializare starea general a jocului
         ''''''''''''''''''''''''''''''''
 
@@ -85,9 +82,8 @@ Module A_initializare_program
                     vector_numar_jocuri(nr_jucatori * 2 + 6 + i) = i + 1
                 Next
 
-            ' putere holds True, so this branch runs when optiune_joc(1) is checked. Between them
-            ' the two Case arms cover both Boolean values.
-            Case putere
+            ' optiune_joc(1) checked.
+            Case True
 
                 ''initializare vectorul numar jocuri
                 For k = 1 To nr_jucatori

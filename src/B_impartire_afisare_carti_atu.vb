@@ -1,8 +1,8 @@
 Module B_impartire_afisare_carti_atu
     Public Sub impartire_carti_si_atu() 'jucatorul curent il prinde pe primul
         Dim repetare As Boolean
-        Dim carte_generata, cartea_aleasa, cartea_atu, schimb As Byte
-        Dim i, contor_temporar, contor_culoare, contor_culoare_existenta As Byte
+        Dim cartea_aleasa, cartea_atu, schimb As Byte
+        Dim i, contor_temporar, contor_culoare As Byte
         Dim contor_jucator, contor_optimizare As Byte
         ' A new array each deal, so every deal starts with all cards free; index 1 to nr_jucatori
         ' * 8 reaches 48 with six players.
@@ -46,7 +46,6 @@ Module B_impartire_afisare_carti_atu
             ' ReDim clears the previous player's cards before this one is grouped.
             ReDim carti_temporar(8)
             ReDim carti_culoare(8)
-            contor_culoare_existenta = 1
             contor_culoare = 0
             For contor_optimizare = 1 To joc_curent
                 carti_temporar(contor_optimizare) = carti_jucatori(contor_jucator, contor_optimizare)

@@ -6,8 +6,6 @@ Module E_calculare_punctaj_jucatori
     Sub calculare_punctaj()
         Dim jucator As Integer
         Dim count As Byte
-        Dim count_output(6) As Object
-        Dim count_suma(6) As Object
         For jucator = 1 To nr_jucatori
             If joc_curent = 1 Then
                 resetare_vector_premiere()

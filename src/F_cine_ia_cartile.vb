@@ -4,8 +4,7 @@ Module F_cine_ia_cartile
     Sub cine_le_ia()
 
         Dim jucator As Byte
-        Dim text_carte_jucator As String
-        Dim  puncte_carte, cine_a_iesit As Byte
+        Dim puncte_carte, cine_a_iesit As Byte
 
         puncte_carte = vector_carti_date(prima_mana)
         cine_a_iesit = prima_mana
@@ -40,8 +39,6 @@ Module F_cine_ia_cartile
             image_rand(jucator).Visible = False
         Next jucator
 
-        text_carte_jucator = ""
-        text_carte_jucator = ""
         vector_facute(cine_a_iesit) += 1
         For jucator = 1 To nr_jucatori
             label_facute((contor_joc - 1) * 6 + jucator).Text = vector_facute(jucator)

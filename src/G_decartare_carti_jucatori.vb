@@ -68,14 +68,14 @@ Module G_decartare_carti_jucatori
     End Sub
 
     Sub decartare_robot(ByVal jucator_curent)
-        Dim carte_atu, carte_mica_atu As Byte
+        Dim carte_atu As Byte
         Dim vector_carti_atu(8) As Byte
         Dim vector_carti_atu_pozitii(8) As Byte
         Dim carti_atu, carti_ateu As Byte
         Dim ordonat As Boolean
         Dim carte_mica_culoare, carte_mica_culoare_pozitie, carte_mica_culoare_atu, carte_mica_culoare_atu_pozitie As Byte
         Dim vector_carti_ateu(8), vector_carti_ateu_pozitii(8) As Byte
-        Dim carte_cea_mai_mare, carte_culoare_neateu_pozitie, carte_atu_mica, carte_atu_mica_pozitie, carte_cea_mai_mare_pozitie, carte_mica_socita, carte_mica_socita_pozitie As Byte
+        Dim carte_cea_mai_mare, carte_atu_mica, carte_atu_mica_pozitie, carte_mica_socita, carte_mica_socita_pozitie As Byte
         Dim carte_mica_socita_neatu, carte_mica_socita_neatu_pozitie, carte_cea_mai_mica, carte_cea_mai_mica_pozitie As Byte
         Dim carte_trage, carte_trage_pozitia As Byte
         Dim carte_mica_pozitie_temp, carte_mica_pozitie_temp_pozitie As Byte
@@ -90,7 +90,6 @@ Module G_decartare_carti_jucatori
         Next
 
         carte_trage = 0
-        carte_mica_atu = 0
         carte_mica_socita_neatu = 0
         carte_mica_socita_neatu_pozitie = 0
         carte_cea_mai_mare = 0
@@ -98,14 +97,12 @@ Module G_decartare_carti_jucatori
         carte_mica_culoare = 0
         carte_mica_culoare_atu = 0
         carte_mica_socita = 0
-        carte_culoare_neateu_pozitie = 0
         carte_atu_mica = 0
         carte_cea_mai_mica = 0
         carte_trage_pozitia = 0
         carte_mica_culoare_pozitie = 0
         carte_mica_culoare_atu_pozitie = 0
         carte_mica_socita_pozitie = 0
-        carte_cea_mai_mare_pozitie = 0
         carte_atu_mica_pozitie = 0
         carte_cea_mai_mica_pozitie = 0
         carte_mica_pozitie_temp = 0

@@ -106,10 +106,8 @@ Module G_prelucrare_parte_grafica
         ' A maximized form would not take the width and position set below.
         forma_masa.WindowState = FormWindowState.Normal
         forma_masa.Width = 1120 - (6 - nr_jucatori) * 70
-        Dim dim_ecran_1 As String
-        dim_ecran_1 = Screen.PrimaryScreen.Bounds.Width.ToString
         ' Centres the form on the primary screen; with 3 players the width is 910.
-        forma_masa.Left = CInt(CInt(dim_ecran_1) / 2 - forma_masa.Width / 2)
+        forma_masa.Left = CInt(Screen.PrimaryScreen.Bounds.Width / 2 - forma_masa.Width / 2)
         For i = 1 To 4
             ' The legend stands under the table, which grows 45 for each player above three.
             label_legenda(i).Top = 548 - (6 - nr_jucatori) * 45

@@ -1,10 +1,8 @@
 Module I_parte_comuna
 
     Function determinare_index(ByVal control As Control, ByVal nr_crt As Byte) As Byte
-        Dim index As Byte
         ' Takes the name from position nr_crt on as a number: label_joc12 with 10 gives 12.
-        index = CInt(Mid(control.Name, nr_crt))
-        Return index
+        Return CInt(Mid(control.Name, nr_crt))
     End Function
 
     Sub verificare_joc_inceput()
