@@ -96,11 +96,11 @@ Module G_prelucrare_parte_grafica
         linie_orizontala(nr_jucatori + 8).Height = 2
         linie_orizontala(2 * nr_jucatori + 8).Height = 2
         linie_orizontala(2 * nr_jucatori + 14).Height = 2
-        ' 12 + 3 per player: 21 games for 3 players, 30 for 6, the same count made visible below.
-        For i = 1 To 21 + (nr_jucatori - 3) * 3
+        ' 12 + 3 per player: 21 games for 3 players, 30 for 6.
+        For i = 1 To nr_total_jocuri
             label_joc(i).Text = vector_numar_jocuri(i)
         Next
-        For i = 1 To 30 - (6 - nr_jucatori) * 3
+        For i = 1 To nr_total_jocuri
             label_joc(i).Visible = True
         Next
         ' A maximized form would not take the width and position set below.
