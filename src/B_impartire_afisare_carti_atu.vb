@@ -3,7 +3,7 @@ Module B_impartire_afisare_carti_atu
         Dim repetare As Boolean
         Dim cartea_aleasa, cartea_atu, schimb As Byte
         Dim i, contor_temporar, contor_culoare As Byte
-        Dim contor_jucator, contor_optimizare As Byte
+        Dim contor_jucator, contor_carte As Byte
         ' A new array each deal, so every deal starts with all cards free; index 1 to nr_jucatori
         ' * 8 reaches 48 with six players.
         Dim cartea_situata(48) As Boolean
@@ -13,7 +13,7 @@ Module B_impartire_afisare_carti_atu
         forma_masa.image_carti_atu.Visible = False
         jucator_curent = primul
         For contor_jucator = 1 To nr_jucatori
-            For contor_optimizare = 1 To joc_curent
+            For contor_carte = 1 To joc_curent
                 Do
                     ' Redraws until a free card comes up, then shifts it into the top nr_jucatori
                     ' * 8 codes ending at 52, e.g. four players give 21 to 52.
@@ -21,8 +21,8 @@ Module B_impartire_afisare_carti_atu
                 Loop While cartea_situata(cartea_aleasa) = True
                 cartea_situata(cartea_aleasa) = True
                 cartea_aleasa = cartea_aleasa + 52 - nr_jucatori * 8
-                carti_jucatori(jucator_curent, contor_optimizare) = cartea_aleasa
-            Next contor_optimizare
+                carti_jucatori(jucator_curent, contor_carte) = cartea_aleasa
+            Next contor_carte
             jucator_curent = jucator_curent + 1
             If jucator_curent > nr_jucatori Then jucator_curent = jucator_curent - nr_jucatori
         Next contor_jucator
@@ -47,19 +47,19 @@ Module B_impartire_afisare_carti_atu
             ReDim carti_temporar(8)
             ReDim carti_culoare(8)
             contor_culoare = 0
-            For contor_optimizare = 1 To joc_curent
-                carti_temporar(contor_optimizare) = carti_jucatori(contor_jucator, contor_optimizare)
-            Next contor_optimizare 'gata copierea culorilor existente
+            For contor_carte = 1 To joc_curent
+                carti_temporar(contor_carte) = carti_jucatori(contor_jucator, contor_carte)
+            Next contor_carte 'gata copierea culorilor existente
 
             ' Cards are grouped by suit (Mod 4), so the cards of one suit end up next to each
             ' other.
             For contor_temporar = 0 To 3
-                For contor_optimizare = 1 To joc_curent 'cautam carti
-                    If carti_temporar(contor_optimizare) Mod 4 = contor_temporar Then
+                For contor_carte = 1 To joc_curent 'cautam carti
+                    If carti_temporar(contor_carte) Mod 4 = contor_temporar Then
                         contor_culoare = contor_culoare + 1
-                        carti_culoare(contor_culoare) = carti_temporar(contor_optimizare)
+                        carti_culoare(contor_culoare) = carti_temporar(contor_carte)
                     End If
-                Next contor_optimizare
+                Next contor_carte
             Next contor_temporar
 
             Do
@@ -76,37 +76,37 @@ Module B_impartire_afisare_carti_atu
                 Next i
             Loop While repetare = True
 
-            For contor_optimizare = 1 To joc_curent 'am sortat
-                carti_jucatori(contor_jucator, contor_optimizare) = carti_culoare(contor_optimizare)
-            Next contor_optimizare
+            For contor_carte = 1 To joc_curent 'am sortat
+                carti_jucatori(contor_jucator, contor_carte) = carti_culoare(contor_carte)
+            Next contor_carte
         Next contor_jucator
 
         'afisarea cartilor
-        For contor_optimizare = 1 To 48
-            image_carti_jucatori(contor_optimizare).Visible = False
-            image_carti_jucatori(contor_optimizare).Image = picture_carti(55).Image
-        Next contor_optimizare
+        For contor_carte = 1 To 48
+            image_carti_jucatori(contor_carte).Visible = False
+            image_carti_jucatori(contor_carte).Image = picture_carti(55).Image
+        Next contor_carte
 
         jucator_curent = primul
         For contor_jucator = 1 To nr_jucatori
-            For contor_optimizare = 1 To joc_curent
+            For contor_carte = 1 To joc_curent
                 ' In a one-card round with optiune_joc_frunte, player 1 sees every card but his
                 ' own; otherwise only his own are face up.
                 If joc_curent = 1 And forma_optiuni.optiune_joc_frunte.Checked = True Then
                     If jucator_curent <> 1 Then
-                        image_carti_jucatori((jucator_curent - 1) * 8 + contor_optimizare).Image = picture_carti(carti_jucatori(jucator_curent, contor_optimizare) + (pachet_carti_ales - 1) * 55).Image
+                        image_carti_jucatori((jucator_curent - 1) * 8 + contor_carte).Image = picture_carti(carti_jucatori(jucator_curent, contor_carte) + (pachet_carti_ales - 1) * 55).Image
                     End If
                 Else
                     If jucator_curent = 1 Then
-                        image_carti_jucatori((jucator_curent - 1) * 8 + contor_optimizare).Image = picture_carti(carti_jucatori(jucator_curent, contor_optimizare) + (pachet_carti_ales - 1) * 55).Image
+                        image_carti_jucatori((jucator_curent - 1) * 8 + contor_carte).Image = picture_carti(carti_jucatori(jucator_curent, contor_carte) + (pachet_carti_ales - 1) * 55).Image
                     End If
                 End If
                 ' Slots run eight per player, (jucator_curent - 1) * 8 + card.
-                image_carti_jucatori((jucator_curent - 1) * 8 + contor_optimizare).Visible = True
+                image_carti_jucatori((jucator_curent - 1) * 8 + contor_carte).Visible = True
                 If forma_optiuni.optiune_viteza.Checked = True Then
                     Call asteptare_impartire_carti()
                 End If
-            Next contor_optimizare
+            Next contor_carte
             jucator_curent = jucator_curent + 1
             If jucator_curent > nr_jucatori Then jucator_curent = jucator_curent - nr_jucatori
         Next contor_jucator

@@ -5,7 +5,7 @@ Module E_calculare_punctaj_jucatori
 
     Sub calculare_punctaj()
         Dim jucator As Integer
-        Dim count As Byte
+        Dim diferenta As Byte
         For jucator = 1 To nr_jucatori
             If joc_curent = 1 Then
                 resetare_vector_premiere()
@@ -30,13 +30,13 @@ Module E_calculare_punctaj_jucatori
             Else
                 'daca am mai stricat sau mai putin
                 If vector_facute(jucator) > vector_licitate(jucator) Then
-                    count = vector_facute(jucator) - vector_licitate(jucator)
+                    diferenta = vector_facute(jucator) - vector_licitate(jucator)
                 End If
                 If vector_facute(jucator) < vector_licitate(jucator) Then
-                    count = vector_licitate(jucator) - vector_facute(jucator)
+                    diferenta = vector_licitate(jucator) - vector_facute(jucator)
                 End If
 
-                scor_jucatori(jucator, contor_joc) = scor_jucatori(jucator, contor_joc - 1) - count
+                scor_jucatori(jucator, contor_joc) = scor_jucatori(jucator, contor_joc - 1) - diferenta
                 If joc_curent <> 1 Then
                     If vector_premiere(jucator) > 0 Then
                         vector_premiere(jucator) = 0
