@@ -1,4 +1,0 @@
-Partial Class forma_masa
-    Inherits System.Windows.Forms.Form
-
-End Class
